@@ -3,6 +3,8 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Dim con(), str(), tem(), cut() As String
+
     ''' <summary>
     ''' This reads game.lua once and fills 54 sliders with their labels and 20 text boxes, strictly
     ''' in the order of cut. There is no error handling, so the first missing key, non-numeric value

@@ -1,0 +1,74 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Each test runs Form1 as the program does, in a fresh copy of the stand-in game folder made the
+' current directory. Message boxes are closed as soon as they show, and their captions noted.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly home As String = Directory.GetCurrentDirectory()
+    Private ReadOnly game As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly lua As String = Path.Combine(game, "bindata", "lua", "game.lua")
+    Private ReadOnly original As String
+    Private ReadOnly captions As New List(Of String)
+    Private WithEvents closer As New Timer With {.Interval = 100}
+    Private form As Form1
+
+    Public Sub New()
+        Dim stubs As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until Directory.Exists(Path.Combine(stubs, "stubs", "game"))
+            stubs = Path.GetDirectoryName(stubs.TrimEnd(Path.DirectorySeparatorChar))
+        Loop
+        stubs = Path.Combine(stubs, "stubs", "game")
+        For Each file As String In Directory.GetFiles(stubs, "*", SearchOption.AllDirectories)
+            Dim copy As String = game & file.Substring(stubs.Length)
+            Directory.CreateDirectory(Path.GetDirectoryName(copy))
+            System.IO.File.Copy(file, copy)
+        Next
+        original = System.IO.File.ReadAllText(lua)
+        Directory.SetCurrentDirectory(game)
+        closer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        closer.Dispose()
+        If form IsNot Nothing Then form.Dispose()
+        Directory.SetCurrentDirectory(home)
+        Directory.Delete(game, True)
+    End Sub
+
+    Private Sub closer_Tick(sender As Object, e As EventArgs) Handles closer.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not TypeOf box Is Form1 Then
+                captions.Add(box.Text)
+                box.Close()
+            End If
+        Next
+    End Sub
+
+    Private Function Open() As Form1
+        form = New Form1()
+        form.Show()
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub LoadFillsSlidersLabelsAndLevelBoxes()
+        Open()
+        Assert.Equal(15, form.TrackBar2.Value)
+        Assert.Equal("1.5", form.Label3.Text)
+        Assert.Equal(50, form.TrackBar39.Value)
+        Assert.Equal("0.005", form.Label77.Text)
+        Assert.Equal(45, form.TrackBar54.Value)
+        Assert.Equal("0", form.TextBox1.Text)
+        Assert.Equal("10450", form.TextBox20.Text)
+        Assert.Empty(captions)
+    End Sub
+
+    <Fact>
+    Public Sub LoadWithoutGameLuaTellsAndCloses()
+        System.IO.File.Delete(lua)
+        Open()
+        Assert.Equal({"出错"}, captions)
+        Assert.True(form.IsDisposed)
+    End Sub
+End Class
