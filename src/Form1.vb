@@ -847,4 +847,247 @@ Partial Public Class Form1
             Me.TextBox20.Text = Me.TextBox20.Text.Replace(" ", "")
         End If
     End Sub
+
+    '滑块移动时在数值标签中显示新的数值 (滑块的值除以读取时乘上的倍数)
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+        Me.Label1.Text = Me.TrackBar1.Value
+    End Sub
+
+    Private Sub TrackBar2_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar2.Scroll
+        Me.Label3.Text = Me.TrackBar2.Value / 10
+    End Sub
+
+    Private Sub TrackBar3_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar3.Scroll
+        Me.Label5.Text = Me.TrackBar3.Value / 100
+    End Sub
+
+    Private Sub TrackBar4_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar4.Scroll
+        Me.Label7.Text = Me.TrackBar4.Value
+    End Sub
+
+    Private Sub TrackBar5_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar5.Scroll
+        Me.Label9.Text = Me.TrackBar5.Value / 10
+    End Sub
+
+    Private Sub TrackBar6_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar6.Scroll
+        Me.Label11.Text = Me.TrackBar6.Value / 10
+    End Sub
+
+    Private Sub TrackBar7_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar7.Scroll
+        Me.Label13.Text = Me.TrackBar7.Value / 10
+    End Sub
+
+    Private Sub TrackBar8_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar8.Scroll
+        Me.Label15.Text = Me.TrackBar8.Value / 10
+    End Sub
+
+    Private Sub TrackBar9_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar9.Scroll
+        Me.Label17.Text = Me.TrackBar9.Value / 10
+    End Sub
+
+    Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll
+        Me.Label19.Text = Me.TrackBar10.Value / 10
+    End Sub
+
+    Private Sub TrackBar11_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar11.Scroll
+        Me.Label21.Text = Me.TrackBar11.Value / 10
+    End Sub
+
+    Private Sub TrackBar12_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar12.Scroll
+        Me.Label23.Text = Me.TrackBar12.Value / 10
+    End Sub
+
+    Private Sub TrackBar13_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar13.Scroll
+        Me.Label25.Text = Me.TrackBar13.Value / 10
+    End Sub
+
+    Private Sub TrackBar14_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar14.Scroll
+        Me.Label27.Text = Me.TrackBar14.Value
+    End Sub
+
+    Private Sub TrackBar15_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar15.Scroll
+        Me.Label29.Text = Me.TrackBar15.Value
+    End Sub
+
+    Private Sub TrackBar16_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar16.Scroll
+        Me.Label31.Text = Me.TrackBar16.Value
+    End Sub
+
+    Private Sub TrackBar17_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar17.Scroll
+        Me.Label33.Text = Me.TrackBar17.Value / 10
+    End Sub
+
+    Private Sub TrackBar18_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar18.Scroll
+        Me.Label35.Text = Me.TrackBar18.Value / 10
+    End Sub
+
+    Private Sub TrackBar19_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar19.Scroll
+        Me.Label37.Text = Me.TrackBar19.Value / 10
+    End Sub
+
+    Private Sub TrackBar20_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar20.Scroll
+        Me.Label39.Text = Me.TrackBar20.Value
+    End Sub
+
+    Private Sub TrackBar21_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar21.Scroll
+        Me.Label41.Text = Me.TrackBar21.Value
+    End Sub
+
+    Private Sub TrackBar22_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar22.Scroll
+        Me.Label43.Text = Me.TrackBar22.Value
+    End Sub
+
+    Private Sub TrackBar23_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar23.Scroll
+        Me.Label45.Text = Me.TrackBar23.Value / 10
+    End Sub
+
+    Private Sub TrackBar24_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar24.Scroll
+        Me.Label47.Text = Me.TrackBar24.Value / 10
+    End Sub
+
+    Private Sub TrackBar25_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar25.Scroll
+        Me.Label49.Text = Me.TrackBar25.Value / 10
+    End Sub
+
+    Private Sub TrackBar26_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar26.Scroll
+        Me.Label51.Text = Me.TrackBar26.Value / 10
+    End Sub
+
+    Private Sub TrackBar27_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar27.Scroll
+        Me.Label53.Text = Me.TrackBar27.Value / 10
+    End Sub
+
+    Private Sub TrackBar28_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar28.Scroll
+        Me.Label55.Text = Me.TrackBar28.Value / 10
+    End Sub
+
+    Private Sub TrackBar29_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar29.Scroll
+        Me.Label57.Text = Me.TrackBar29.Value / 10
+    End Sub
+
+    Private Sub TrackBar30_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar30.Scroll
+        Me.Label59.Text = Me.TrackBar30.Value / 100
+    End Sub
+
+    Private Sub TrackBar31_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar31.Scroll
+        Me.Label61.Text = Me.TrackBar31.Value
+    End Sub
+
+    Private Sub TrackBar32_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar32.Scroll
+        Me.Label63.Text = Me.TrackBar32.Value / 100
+    End Sub
+
+    Private Sub TrackBar33_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar33.Scroll
+        Me.Label65.Text = Me.TrackBar33.Value
+    End Sub
+
+    Private Sub TrackBar34_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar34.Scroll
+        Me.Label67.Text = Me.TrackBar34.Value / 100
+    End Sub
+
+    Private Sub TrackBar35_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar35.Scroll
+        Me.Label69.Text = Me.TrackBar35.Value / 100
+    End Sub
+
+    Private Sub TrackBar36_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar36.Scroll
+        Me.Label71.Text = Me.TrackBar36.Value / 100
+    End Sub
+
+    Private Sub TrackBar37_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar37.Scroll
+        Me.Label73.Text = Me.TrackBar37.Value
+    End Sub
+
+    Private Sub TrackBar38_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar38.Scroll
+        Me.Label75.Text = Me.TrackBar38.Value / 100
+    End Sub
+
+    Private Sub TrackBar39_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar39.Scroll
+        Me.Label77.Text = Me.TrackBar39.Value / 10000
+    End Sub
+
+    Private Sub TrackBar40_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar40.Scroll
+        Me.Label79.Text = Me.TrackBar40.Value
+    End Sub
+
+    Private Sub TrackBar41_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar41.Scroll
+        Me.Label81.Text = Me.TrackBar41.Value
+    End Sub
+
+    Private Sub TrackBar42_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar42.Scroll
+        Me.Label83.Text = Me.TrackBar42.Value
+    End Sub
+
+    Private Sub TrackBar43_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar43.Scroll
+        Me.Label85.Text = Me.TrackBar43.Value
+    End Sub
+
+    Private Sub TrackBar44_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar44.Scroll
+        Me.Label87.Text = Me.TrackBar44.Value
+    End Sub
+
+    Private Sub TrackBar45_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar45.Scroll
+        Me.Label89.Text = Me.TrackBar45.Value
+    End Sub
+
+    Private Sub TrackBar46_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar46.Scroll
+        Me.Label91.Text = Me.TrackBar46.Value
+    End Sub
+
+    Private Sub TrackBar47_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar47.Scroll
+        Me.Label93.Text = Me.TrackBar47.Value
+    End Sub
+
+    Private Sub TrackBar48_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar48.Scroll
+        Me.Label95.Text = Me.TrackBar48.Value
+    End Sub
+
+    Private Sub TrackBar49_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar49.Scroll
+        Me.Label97.Text = Me.TrackBar49.Value
+    End Sub
+
+    Private Sub TrackBar50_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar50.Scroll
+        Me.Label99.Text = Me.TrackBar50.Value
+    End Sub
+
+    Private Sub TrackBar51_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar51.Scroll
+        Me.Label101.Text = Me.TrackBar51.Value
+    End Sub
+
+    Private Sub TrackBar52_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar52.Scroll
+        Me.Label103.Text = Me.TrackBar52.Value
+    End Sub
+
+    Private Sub TrackBar53_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar53.Scroll
+        Me.Label105.Text = Me.TrackBar53.Value
+    End Sub
+
+    Private Sub TrackBar54_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar54.Scroll
+        Me.Label107.Text = Me.TrackBar54.Value
+    End Sub
+
+    '保存设置
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        '第一次保存前把原来的 game.lua 留作 game.lua.bak
+        If Dir(".\bindata\lua\game.lua.bak") = "" Then
+            FileCopy(".\bindata\lua\game.lua", ".\bindata\lua\game.lua.bak")
+        End If
+
+        ' The file is rebuilt from the pieces Form1_Load kept: each value goes back between its key
+        ' and its comma. A slider's value is its label's text; a level box's number takes the place
+        ' of the old number, so the " }" after the last Amount of a table stays.
+        Dim s As String = ""
+        For i As Integer = 0 To 73
+            If i < 54 Then
+                con(i) = Me.Controls.Find("Label" & (2 * i + 1), True)(0).Text
+            Else
+                con(i) = con(i).Replace(con(i).Replace("}", "").Replace(" ", ""), Me.Controls.Find("TextBox" & (i - 53), True)(0).Text)
+            End If
+            s = s & str(i) & cut(i) & con(i) & ","
+        Next
+
+        Dim sw As New System.IO.StreamWriter(".\bindata\lua\game.lua", False)
+        sw.Write(s & tem(73))
+        sw.Close()
+        MsgBox("设置已保存到 game.lua", vbInformation, "保存设置")
+    End Sub
 End Class

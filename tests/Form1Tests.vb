@@ -51,6 +51,25 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' Raises a control's event as the user's action does, through its protected On... method.
+    Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
+    Private Shared Sub Slide(bar As TrackBar, value As Integer)
+        bar.Value = value
+        Raise(bar, "OnScroll", EventArgs.Empty)
+    End Sub
+
+    ' Opens Form1, moves TrackBar2 to 2.3, types 11000 into the last level box and saves.
+    Private Function SaveChange() As String
+        Open()
+        Slide(form.TrackBar2, 23)
+        form.TextBox20.Text = "11000"
+        form.Button1.PerformClick()
+        Return original.Replace("HeroKillPerLevel = 1.5,", "HeroKillPerLevel = 2.3,").Replace("{ Amount = 10450 },", "{ Amount = 11000 },")
+    End Function
+
     <Fact>
     Public Sub LoadFillsSlidersLabelsAndLevelBoxes()
         Open()
@@ -70,5 +89,37 @@ Public Class Form1Tests
         Open()
         Assert.Equal({"出错"}, captions)
         Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub SliderShowsItsValueOverItsFactor()
+        Open()
+        Slide(form.TrackBar2, 23)
+        Assert.Equal("2.3", form.Label3.Text)
+        Slide(form.TrackBar30, 75)
+        Assert.Equal("0.75", form.Label59.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesShownValuesInPlaceAndKeepsTheOriginal()
+        Dim expected As String = SaveChange()
+        Assert.Equal({"保存设置"}, captions)
+        Assert.Equal(expected, System.IO.File.ReadAllText(lua))
+        Assert.Equal(original, System.IO.File.ReadAllText(lua & ".bak"))
+
+        form.Dispose()
+        Open()
+        Assert.Equal(23, form.TrackBar2.Value)
+        Assert.Equal("11000", form.TextBox20.Text)
+        form.Button1.PerformClick()
+        Assert.Equal(expected, System.IO.File.ReadAllText(lua))
+        Assert.Equal(original, System.IO.File.ReadAllText(lua & ".bak"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithNoChangeLeavesTheFileAsItWas()
+        Open()
+        form.Button1.PerformClick()
+        Assert.Equal(original, System.IO.File.ReadAllText(lua))
     End Sub
 End Class
