@@ -1090,4 +1090,33 @@ Partial Public Class Form1
         sw.Close()
         MsgBox("设置已保存到 game.lua", vbInformation, "保存设置")
     End Sub
+
+    '还原默认
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Dir(".\bindata\lua\game.lua.bak") = "" Then
+            MsgBox("尚未保存过设置,当前已是默认设置", vbInformation, "还原默认")
+        Else
+            FileCopy(".\bindata\lua\game.lua.bak", ".\bindata\lua\game.lua")
+            Form1_Load(sender, e)
+        End If
+    End Sub
+
+    '启动游戏
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If Dir(".\bin\Demigod.exe") = "" Then
+            MsgBox("找不到 bin\Demigod.exe,请把本程序放在游戏目录下", vbInformation, "出错")
+        Else
+            '联网对战时先还原默认规则,使所有玩家的规则相同
+            If Me.RadioButton2.Checked Then
+                Button2_Click(sender, e)
+            End If
+            Process.Start(".\bin\Demigod.exe")
+        End If
+    End Sub
+
+    '启动模式的说明
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        MsgBox("单机游戏: 按 game.lua 中现在的规则启动游戏" & vbCrLf & _
+               "联网对战: 先还原默认规则再启动游戏,使所有玩家的规则相同", vbInformation, "说明")
+    End Sub
 End Class

@@ -70,6 +70,15 @@ Public Class Form1Tests
         Return original.Replace("HeroKillPerLevel = 1.5,", "HeroKillPerLevel = 2.3,").Replace("{ Amount = 10450 },", "{ Amount = 11000 },")
     End Function
 
+    Private Function GameStarted() As Boolean
+        Dim waited As New Stopwatch()
+        waited.Start()
+        Do Until System.IO.File.Exists("started.log") OrElse waited.ElapsedMilliseconds > 30000
+            Threading.Thread.Sleep(100)
+        Loop
+        Return System.IO.File.Exists("started.log")
+    End Function
+
     <Fact>
     Public Sub LoadFillsSlidersLabelsAndLevelBoxes()
         Open()
@@ -121,5 +130,56 @@ Public Class Form1Tests
         Open()
         form.Button1.PerformClick()
         Assert.Equal(original, System.IO.File.ReadAllText(lua))
+    End Sub
+
+    <Fact>
+    Public Sub RestoreBringsBackTheOriginalFileAndValues()
+        SaveChange()
+        form.Button2.PerformClick()
+        Assert.Equal(original, System.IO.File.ReadAllText(lua))
+        Assert.Equal(15, form.TrackBar2.Value)
+        Assert.Equal("1.5", form.Label3.Text)
+        Assert.Equal("10450", form.TextBox20.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RestoreWithoutBackupChangesNothing()
+        Open()
+        form.Button2.PerformClick()
+        Assert.Equal({"还原默认"}, captions)
+        Assert.Equal(original, System.IO.File.ReadAllText(lua))
+    End Sub
+
+    <Fact>
+    Public Sub StartGameAloneKeepsTheSavedRules()
+        Dim expected As String = SaveChange()
+        form.Button6.PerformClick()
+        Assert.True(GameStarted())
+        Assert.Equal(expected, System.IO.File.ReadAllText(lua))
+    End Sub
+
+    <Fact>
+    Public Sub StartGameOnlineRestoresTheDefaultRulesFirst()
+        SaveChange()
+        form.RadioButton2.Checked = True
+        form.Button6.PerformClick()
+        Assert.True(GameStarted())
+        Assert.Equal(original, System.IO.File.ReadAllText(lua))
+    End Sub
+
+    <Fact>
+    Public Sub StartGameWithoutTheExecutableStartsNothing()
+        System.IO.File.Delete(Path.Combine(game, "bin", "Demigod.exe"))
+        Open()
+        form.Button6.PerformClick()
+        Assert.Equal({"出错"}, captions)
+        Assert.False(System.IO.File.Exists("started.log"))
+    End Sub
+
+    <Fact>
+    Public Sub ModeLinkExplainsTheModes()
+        Open()
+        Raise(form.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0)))
+        Assert.Equal({"说明"}, captions)
     End Sub
 End Class
