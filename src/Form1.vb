@@ -1101,6 +1101,25 @@ Partial Public Class Form1
         End If
     End Sub
 
+    '访问论坛
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Process.Start("http://forums.demigodthegame.com/")
+    End Sub
+
+    '使用帮助
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        MsgBox("1. 把本程序放在游戏目录下,并把 dgdata.zip 解压到 bindata 文件夹" & vbCrLf & _
+               "2. 拖动滑块修改各项数值,英雄基础经验值只能填写整数" & vbCrLf & _
+               "3. 保存设置: 把修改写入 game.lua" & vbCrLf & _
+               "4. 还原默认: 恢复第一次保存前的原始设置" & vbCrLf & _
+               "5. 启动游戏: 按所选的启动模式启动游戏", vbInformation, "使用帮助")
+    End Sub
+
+    '关闭程序
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Me.Close()
+    End Sub
+
     '启动游戏
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If Dir(".\bin\Demigod.exe") = "" Then

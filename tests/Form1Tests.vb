@@ -182,4 +182,18 @@ Public Class Form1Tests
         Raise(form.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(form.LinkLabel1.Links(0)))
         Assert.Equal({"说明"}, captions)
     End Sub
+
+    <Fact>
+    Public Sub HelpShowsHowToUseTheProgram()
+        Open()
+        form.Button4.PerformClick()
+        Assert.Equal({"使用帮助"}, captions)
+    End Sub
+
+    <Fact>
+    Public Sub CloseEndsTheProgram()
+        Open()
+        form.Button5.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
