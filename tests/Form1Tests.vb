@@ -45,11 +45,10 @@ Public Class Form1Tests
         Next
     End Sub
 
-    Private Function Open() As Form1
+    Private Sub Open()
         form = New Form1()
         form.Show()
-        Return form
-    End Function
+    End Sub
 
     ' Raises a control's event as the user's action does, through its protected On... method.
     Private Shared Sub Raise(control As Control, method As String, e As EventArgs)
@@ -71,8 +70,7 @@ Public Class Form1Tests
     End Function
 
     Private Function GameStarted() As Boolean
-        Dim waited As New Stopwatch()
-        waited.Start()
+        Dim waited As Stopwatch = Stopwatch.StartNew()
         Do Until System.IO.File.Exists("started.log") OrElse waited.ElapsedMilliseconds > 30000
             Threading.Thread.Sleep(100)
         Loop
