@@ -19,9 +19,9 @@ Partial Public Class Form1
             ' to close.
             Me.Close()
         Else
-            ' This FileStream constructor asks for read and write access. A read-only game.lua, or
-            ' one another program holds open for writing, throws here even though Dir found it.
-            Dim fs As New System.IO.FileStream(".\bindata\lua\game.lua", IO.FileMode.Open)
+            ' The file is only read here, so only read access is asked for: a read-only game.lua,
+            ' or one the running game holds open for reading, still loads.
+            Dim fs As New System.IO.FileStream(".\bindata\lua\game.lua", IO.FileMode.Open, IO.FileAccess.Read)
             Dim sr As System.IO.StreamReader
             sr = New System.IO.StreamReader(fs)
             Dim s As String
@@ -163,7 +163,9 @@ Partial Public Class Form1
             ' number format. Non-numeric text throws InvalidCastException, and a number outside
             ' the slider's Minimum to Maximum throws ArgumentOutOfRangeException. Slider n shows
             ' index n - 1 and its label is Label(2n - 1); for example, index 28 goes to TrackBar29
-            ' and Label57.
+            ' and Label57. game.lua writes decimals with a point whatever the user's locale, so
+            ' that culture is the invariant one; the sliders' labels then show and save a point too.
+            System.Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.InvariantCulture
             Me.TrackBar1.Value = con(0)
 
             ' The label gets the raw text, unscaled, exactly as it appears between " = " and the
